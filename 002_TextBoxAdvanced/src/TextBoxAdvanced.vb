@@ -19,11 +19,11 @@ Public Class TextBoxAdvanced
     End Enum
 
     Private sAuthor As String
-    Private onfocusColor As Color
+    Private onfocusColor As Color = Color.Yellow
     Private DefaultColor As Color
  
-    Private bTabularConIntro As Boolean
-    Private bSeleccionarContenidoConGotfocus As Boolean
+    Private bTabularConIntro As Boolean = True
+    Private bSeleccionarContenidoConGotfocus As Boolean = True
 
     Private nTipoCampo As EnumTipoCampo
     Private bTextoSoloMayusculas As Boolean
@@ -214,10 +214,6 @@ Public Class TextBoxAdvanced
     Private Sub onFocusTextBox_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Load
         ' Captures the designer back colour so LostFocus can restore it.
         DefaultColor = TextBox1.BackColor
-        onfocusColor = Color.Yellow
-        bTabularConIntro = True
-        bSeleccionarContenidoConGotfocus = True
-        bObligatorio = False
     End Sub
 
     Private Sub TextBox1_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles TextBox1.KeyPress
@@ -290,14 +286,15 @@ Public Class TextBoxAdvanced
     End Sub
 
     Private Sub TextBox1_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TextBox1.TextChanged
-        If bTextoSoloMayusculas Then
+        ' Lower case wins when both options are on: each step re-raises TextChanged, so running
+        ' both would turn the text back and forth without end.
+        If bTextoSoloMayusculas AndAlso Not bTextoSoloMinusculas Then
             TextBox1.Text = UCase(TextBox1.Text)
             ' Replacing Text moves the caret to the start, so it is put back at the end for typing
             ' to continue.
             TextBox1.SelectionStart = TextBox1.Text.Length
         End If
 
-        ' Runs after the upper-case step, so lower case wins when both options are on.
         If bTextoSoloMinusculas Then
             TextBox1.Text = LCase(TextBox1.Text)
             TextBox1.SelectionStart = TextBox1.Text.Length
