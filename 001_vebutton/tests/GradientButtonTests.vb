@@ -1,0 +1,114 @@
+Imports vebutton.WindowsApplication1
+
+<Assembly: CollectionBehavior(DisableTestParallelization:=True)>
+
+''' <summary>
+''' Buttons set up as Form1's designer sets them, on a magenta form so that what lies outside an
+''' outline shows magenta, and read back by pixel from DrawToBitmap.
+''' </summary>
+Public Class GradientButtonTests
+
+    Private Shared Function OnForm(ByVal button As GradientButton) As GradientButton
+        Dim host As New Form() With {.BackColor = Color.Magenta}
+        button.BackColor = Color.Transparent
+        host.Controls.Add(button)
+        Return button
+    End Function
+
+    Private Shared Function Solid(ByVal shape As GradientButton.ButtonShape, ByVal size As Size) As GradientButton
+        Return OnForm(New GradientButton() With {.Shape = shape, .Size = size, .ButtonBrushType = GradientButton.BrushType.LinearGradientBrush,
+                                                 .ButtonGradientColor1 = Color.Blue, .ButtonGradientColor2 = Color.Blue, .ButtonGradientColor3 = Color.Blue, .Position = 0.5D})
+    End Function
+
+    Friend Shared Function Drawn(ByVal c As Control) As Bitmap
+        Dim bmp As New Bitmap(c.Width, c.Height)
+        c.DrawToBitmap(bmp, New Rectangle(0, 0, c.Width, c.Height))
+        Return bmp
+    End Function
+
+    Friend Shared Function Near(ByVal actual As Color, ByVal expected As Color) As Boolean
+        Return Math.Abs(CInt(actual.R) - expected.R) < 40 AndAlso Math.Abs(CInt(actual.G) - expected.G) < 40 AndAlso Math.Abs(CInt(actual.B) - expected.B) < 40
+    End Function
+
+    Friend Shared Function Same(ByVal a As Bitmap, ByVal b As Bitmap) As Boolean
+        For x = 0 To a.Width - 1
+            For y = 0 To a.Height - 1
+                If a.GetPixel(x, y) <> b.GetPixel(x, y) Then Return False
+            Next
+        Next
+        Return True
+    End Function
+
+    ''' <summary>A 60x60 image, red in its top-left quarter and clear elsewhere.</summary>
+    Friend Shared Function Marked() As Bitmap
+        Dim bmp As New Bitmap(60, 60)
+        Using g = Graphics.FromImage(bmp)
+            g.FillRectangle(Brushes.Red, 0, 0, 30, 30)
+        End Using
+        Return bmp
+    End Function
+
+    <Fact>
+    Public Sub ShapesShowTheFormOutsideTheirOutline()
+        Dim waist = Drawn(Solid(GradientButton.ButtonShape.Waist, New Size(60, 50)))
+        Assert.True(Near(waist.GetPixel(2, 2), Color.Blue), "square corner")
+        Dim rounded = Solid(GradientButton.ButtonShape.Waist, New Size(60, 50))
+        rounded.UL = 20
+        Dim roundedDrawn = Drawn(rounded)
+        Assert.True(Near(roundedDrawn.GetPixel(2, 2), Color.Magenta), "rounded corner")
+        Assert.True(Near(roundedDrawn.GetPixel(57, 2), Color.Blue), "the other corners stay square")
+        Dim circle = Drawn(Solid(GradientButton.ButtonShape.Circle, New Size(80, 77)))
+        Assert.True(Near(circle.GetPixel(8, 8), Color.Magenta))
+        Assert.True(Near(circle.GetPixel(40, 38), Color.Blue))
+        Dim triangle = Drawn(Solid(GradientButton.ButtonShape.Triangular, New Size(46, 64)))
+        Assert.True(Near(triangle.GetPixel(3, 3), Color.Magenta))
+        Assert.True(Near(triangle.GetPixel(23, 6), Color.Blue))
+        Assert.True(Near(triangle.GetPixel(3, 60), Color.Blue))
+    End Sub
+
+    <Fact>
+    Public Sub LinearFillRunsDownAndPathFillRunsOutFromTheCentre()
+        Dim linear = Solid(GradientButton.ButtonShape.Rectangle, New Size(60, 50))
+        linear.ButtonGradientColor1 = Color.Red
+        Dim linearDrawn = Drawn(linear)
+        Assert.True(Near(linearDrawn.GetPixel(30, 2), Color.Red))
+        Assert.True(Near(linearDrawn.GetPixel(30, 47), Color.Blue))
+        Dim radial = OnForm(New GradientButton() With {.Shape = GradientButton.ButtonShape.Rectangle, .Size = New Size(60, 50),
+                            .ButtonGradientColor1 = Color.White, .ButtonGradientColor2 = Color.Gray, .ButtonGradientColor3 = Color.Black,
+                            .CenterPointX = 20, .CenterPointY = 25, .Position = 0.5D})
+        Dim radialDrawn = Drawn(radial)
+        Assert.True(Near(radialDrawn.GetPixel(20, 25), Color.White))
+        Assert.True(Near(radialDrawn.GetPixel(58, 25), Color.Black))
+    End Sub
+
+    <Fact>
+    Public Sub ImageStandsAtItsLocationAndTurnsClockwise()
+        Dim button = Solid(GradientButton.ButtonShape.Rectangle, New Size(100, 100))
+        button.Image = Marked()
+        button.ImageLocationX = 10
+        button.ImageLocationY = 20
+        button.ImageSize = New Size(60, 60)
+        Dim upright = Drawn(button)
+        Assert.True(Near(upright.GetPixel(15, 25), Color.Red))
+        Assert.True(Near(upright.GetPixel(65, 25), Color.Blue))
+        button.ImageRotationAngle = 90
+        Dim turned = Drawn(button)
+        Assert.True(Near(turned.GetPixel(15, 25), Color.Blue))
+        Assert.True(Near(turned.GetPixel(65, 25), Color.Red))
+    End Sub
+
+    <Fact>
+    Public Sub SmallArrowsTurnTheBigArrow()
+        Dim form As New Form1()
+        Dim bigArrow = CType(form.Controls("GradientButton3"), GradientButton)
+        bigArrow.Image = Marked()
+        Dim onClick = GetType(Control).GetMethod("OnClick", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic)
+        For Each arrow In {New With {.Name = "GradientButton6", .Angle = 90}, New With {.Name = "GradientButton5", .Angle = 180},
+                           New With {.Name = "GradientButton7", .Angle = 270}, New With {.Name = "GradientButton4", .Angle = 0}}
+            Dim before = Drawn(bigArrow)
+            onClick.Invoke(form.Controls(arrow.Name), {EventArgs.Empty})
+            Assert.Equal(arrow.Angle, CInt(bigArrow.ImageRotationAngle))
+            Assert.False(Same(before, Drawn(bigArrow)), arrow.Name)
+        Next
+    End Sub
+End Class
