@@ -370,12 +370,91 @@ Namespace WindowsApplication1
             g.Restore(state)
         End Sub
 
+        ''' <summary>
+        ''' Draws the text centred in the button's Font, in its TextStyle: copies of the glyphs
+        ''' behind the face (ForeColor unless the style says otherwise), shifted, shaded or turned.
+        ''' </summary>
         Private Sub DrawText(ByVal g As Graphics)
-            Using face As New SolidBrush(ForeColor), format As New StringFormat()
+            If String.IsNullOrEmpty(Text) Then Return
+            Using glyphs As New GraphicsPath(), format As New StringFormat(), face As New SolidBrush(ForeColor)
                 format.Alignment = StringAlignment.Center
                 format.LineAlignment = StringAlignment.Center
-                g.DrawString(Text, Font, face, ClientRectangle, format)
+                glyphs.AddString(Text, Font.FontFamily, Font.Style, g.DpiY * Font.SizeInPoints / 72, ClientRectangle, format)
+                Select Case mTextStyle
+                    Case Text_Style.Bulge
+                        ' Carved out of the button: lit from the top left, so raised.
+                        FillAt(g, glyphs, Brushes.White, -1, -1)
+                        FillAt(g, glyphs, Brushes.Black, 1, 1)
+                    Case Text_Style.DoWork
+                        ' Chiselled into it: the reverse light, so sunk.
+                        FillAt(g, glyphs, Brushes.Black, -1, -1)
+                        FillAt(g, glyphs, Brushes.White, 1, 1)
+                    Case Text_Style.Relief
+                        ' Embossed: only the edges show, the face is the button's own fill.
+                        FillAt(g, glyphs, Brushes.White, -1, -1)
+                        FillAt(g, glyphs, Brushes.Black, 1, 1)
+                        Using outline = MakeOutline(), fill = MakeFill(outline)
+                            g.FillPath(fill, glyphs)
+                        End Using
+                        Return
+                    Case Text_Style.Three
+                        ' Solid: a stack of darker copies stepping down to the right.
+                        Using side As New SolidBrush(ControlPaint.Dark(ForeColor))
+                            For depth = 4 To 1 Step -1
+                                FillAt(g, glyphs, side, depth, depth)
+                            Next
+                        End Using
+                    Case Text_Style.Distortion
+                        ' Twisted: the glyphs leaned over about the button's centre, and squeezed.
+                        Dim twist As New Matrix()
+                        twist.Translate(-Width / 2.0F, -Height / 2.0F)
+                        twist.Shear(-0.6F, 0, MatrixOrder.Append)
+                        twist.Rotate(-8, MatrixOrder.Append)
+                        twist.Scale(1, 0.8F, MatrixOrder.Append)
+                        twist.Translate(Width / 2.0F, Height / 2.0F, MatrixOrder.Append)
+                        glyphs.Transform(twist)
+                    Case Text_Style.Inverted
+                        ' Reflection: a fainter copy mirrored below the text's foot.
+                        Dim foot = glyphs.GetBounds().Bottom
+                        Using mirrored = CType(glyphs.Clone(), GraphicsPath), faint As New SolidBrush(Color.FromArgb(70, ForeColor))
+                            mirrored.Transform(New Matrix(1, 0, 0, -1, 0, foot * 2))
+                            g.FillPath(faint, mirrored)
+                        End Using
+                    Case Text_Style.Shadow
+                        ' A soft shadow: faint copies spread about a point down to the right.
+                        Using soft As New SolidBrush(Color.FromArgb(40, Color.Black))
+                            For Each spread In {New Point(2, 2), New Point(4, 2), New Point(2, 4), New Point(4, 4), New Point(3, 3)}
+                                FillAt(g, glyphs, soft, spread.X, spread.Y)
+                            Next
+                        End Using
+                    Case Text_Style.Gradient
+                        ' The glyphs run from ForeColor at their top to the button's first colour.
+                        Dim bounds = glyphs.GetBounds()
+                        bounds.Inflate(0, 1)
+                        Using shaded As New LinearGradientBrush(bounds, ForeColor, mColor1, LinearGradientMode.Vertical)
+                            g.FillPath(shaded, glyphs)
+                        End Using
+                        Return
+                    Case Text_Style.Shadow_line
+                        ' A shadow down to the right drawn in hatch lines.
+                        Using hatch As New HatchBrush(HatchStyle.LightUpwardDiagonal, ForeColor, Color.Transparent)
+                            FillAt(g, glyphs, hatch, 4, 4)
+                        End Using
+                    Case Text_Style.Hulun
+                        ' A halo: a wide light outline round the glyphs.
+                        Using halo As New Pen(Color.White, 6)
+                            halo.LineJoin = LineJoin.Round
+                            g.DrawPath(halo, glyphs)
+                        End Using
+                End Select
+                g.FillPath(face, glyphs)
             End Using
+        End Sub
+
+        Private Shared Sub FillAt(ByVal g As Graphics, ByVal glyphs As GraphicsPath, ByVal ink As Brush, ByVal dx As Single, ByVal dy As Single)
+            g.TranslateTransform(dx, dy)
+            g.FillPath(ink, glyphs)
+            g.TranslateTransform(-dx, -dy)
         End Sub
     End Class
 End Namespace

@@ -111,4 +111,49 @@ Public Class GradientButtonTests
             Assert.False(Same(before, Drawn(bigArrow)), arrow.Name)
         Next
     End Sub
+
+    Private Shared Function Styled(ByVal style As GradientButton.Text_Style, ByVal text As String) As Bitmap
+        Dim button = Solid(GradientButton.ButtonShape.Rectangle, New Size(200, 80))
+        button.Font = New Font(FontFamily.GenericSansSerif, 20)
+        button.ForeColor = Color.Black
+        button.TextStyle = style
+        button.Text = text
+        Return Drawn(button)
+    End Function
+
+    ''' <summary>The box round the pixels where a drawing differs from the blank one.</summary>
+    Private Shared Function Ink(ByVal drawing As Bitmap, ByVal blank As Bitmap) As Rectangle
+        Dim box = Rectangle.Empty
+        For x = 0 To drawing.Width - 1
+            For y = 0 To drawing.Height - 1
+                If drawing.GetPixel(x, y) <> blank.GetPixel(x, y) Then
+                    box = If(box.IsEmpty, New Rectangle(x, y, 1, 1), Rectangle.Union(box, New Rectangle(x, y, 1, 1)))
+                End If
+            Next
+        Next
+        Return box
+    End Function
+
+    <Fact>
+    Public Sub EveryTextStyleHasItsOwnLook()
+        Dim styles = CType([Enum].GetValues(GetType(GradientButton.Text_Style)), GradientButton.Text_Style())
+        Dim drawings = styles.Select(Function(style) Styled(style, "Ab")).ToArray()
+        Assert.Equal(10, drawings.Length)
+        For i = 0 To drawings.Length - 1
+            For j = i + 1 To drawings.Length - 1
+                Assert.False(Same(drawings(i), drawings(j)), styles(i).ToString() & " = " & styles(j).ToString())
+            Next
+        Next
+    End Sub
+
+    <Fact>
+    Public Sub ReflectionInksBelowTheTextAndShadowsDownRight()
+        Dim blank = Styled(GradientButton.Text_Style.Bulge, "")
+        Dim plain = Ink(Styled(GradientButton.Text_Style.Bulge, "Ab"), blank)
+        Assert.True(Ink(Styled(GradientButton.Text_Style.Inverted, "Ab"), blank).Bottom > plain.Bottom + 5)
+        For Each shadow In {GradientButton.Text_Style.Shadow, GradientButton.Text_Style.Shadow_line}
+            Dim box = Ink(Styled(shadow, "Ab"), blank)
+            Assert.True(box.Right > plain.Right AndAlso box.Bottom > plain.Bottom, shadow.ToString())
+        Next
+    End Sub
 End Class
