@@ -53,6 +53,11 @@ Namespace WindowsApplication1
         Private mShape As ButtonShape
         Private mTextStyle As Text_Style
 
+        ''' <summary>Turns the image one full turn clockwise in ten steps of 50 ms, about half a second.</summary>
+        Private WithEvents mAnimation As New Timer() With {.Interval = 50}
+        Private Const AnimationSteps As Integer = 10
+        Private mAnimationStep As Integer
+
         Public Sub New()
             SetStyle(ControlStyles.UserPaint Or ControlStyles.AllPaintingInWmPaint Or ControlStyles.OptimizedDoubleBuffer Or
                      ControlStyles.ResizeRedraw Or ControlStyles.SupportsTransparentBackColor, True)
@@ -284,6 +289,19 @@ Namespace WindowsApplication1
             Invalidate()
         End Sub
 
+        ''' <summary>Plays the image animation when the pointer comes in, unless it is playing already.</summary>
+        Protected Overrides Sub OnMouseEnter(ByVal e As EventArgs)
+            MyBase.OnMouseEnter(e)
+            If mImageAnimation AndAlso mImage IsNot Nothing AndAlso Not mAnimation.Enabled Then mAnimation.Start()
+        End Sub
+
+        ''' <summary>The last step brings the turn back to 0, so the image rests at ImageRotationAngle.</summary>
+        Private Sub mAnimation_Tick(ByVal sender As Object, ByVal e As EventArgs) Handles mAnimation.Tick
+            mAnimationStep = (mAnimationStep + 1) Mod AnimationSteps
+            If mAnimationStep = 0 Then mAnimation.Stop()
+            Invalidate()
+        End Sub
+
         Protected Overrides Sub OnPaint(ByVal e As PaintEventArgs)
             MyBase.OnPaint(e)
             Dim g = e.Graphics
@@ -291,7 +309,7 @@ Namespace WindowsApplication1
             Using outline = MakeOutline(), fill = MakeFill(outline)
                 g.FillPath(fill, outline)
             End Using
-            DrawImage(g, mImageRotationAngle)
+            DrawImage(g, mImageRotationAngle + 360.0F * mAnimationStep / AnimationSteps)
             DrawText(g)
         End Sub
 

@@ -39,11 +39,11 @@ Public Class GradientButtonTests
         Return True
     End Function
 
-    ''' <summary>A 60x60 image, red in its top-left quarter and clear elsewhere.</summary>
+    ''' <summary>A 60x60 image, lime in its top-left quarter and clear elsewhere.</summary>
     Friend Shared Function Marked() As Bitmap
         Dim bmp As New Bitmap(60, 60)
         Using g = Graphics.FromImage(bmp)
-            g.FillRectangle(Brushes.Red, 0, 0, 30, 30)
+            g.FillRectangle(Brushes.Lime, 0, 0, 30, 30)
         End Using
         Return bmp
     End Function
@@ -89,12 +89,12 @@ Public Class GradientButtonTests
         button.ImageLocationY = 20
         button.ImageSize = New Size(60, 60)
         Dim upright = Drawn(button)
-        Assert.True(Near(upright.GetPixel(15, 25), Color.Red))
+        Assert.True(Near(upright.GetPixel(15, 25), Color.Lime))
         Assert.True(Near(upright.GetPixel(65, 25), Color.Blue))
         button.ImageRotationAngle = 90
         Dim turned = Drawn(button)
         Assert.True(Near(turned.GetPixel(15, 25), Color.Blue))
-        Assert.True(Near(turned.GetPixel(65, 25), Color.Red))
+        Assert.True(Near(turned.GetPixel(65, 25), Color.Lime))
     End Sub
 
     <Fact>
@@ -155,5 +155,47 @@ Public Class GradientButtonTests
             Dim box = Ink(Styled(shadow, "Ab"), blank)
             Assert.True(box.Right > plain.Right AndAlso box.Bottom > plain.Bottom, shadow.ToString())
         Next
+    End Sub
+
+    <Fact>
+    Public Sub PointerOnTheBigArrowPlaysHalfASecondTurnThatEndsAtItsAngle()
+        Dim form As New Form1()
+        Dim bigArrow = CType(form.Controls("GradientButton3"), GradientButton)
+        Dim still = CType(form.Controls("GradientButton2"), GradientButton)
+        bigArrow.Image = Marked()
+        still.Image = Marked()
+        Dim invoke = Sub(c As Control, name As String) GetType(Control).GetMethod(name, Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(c, {EventArgs.Empty})
+        invoke(form.Controls("GradientButton6"), "OnClick")
+        Dim resting, during, after, stillResting, stillDuring As Bitmap
+        ' Each step runs on a Timer tick inside Application.Run, so the button's own Timer ticks between them.
+        Dim steps As New Queue(Of Action)({
+            Sub()
+                resting = Drawn(bigArrow)
+                stillResting = Drawn(still)
+                invoke(bigArrow, "OnMouseEnter")
+                invoke(still, "OnMouseEnter")
+            End Sub,
+            Sub()
+                during = Drawn(bigArrow)
+                stillDuring = Drawn(still)
+            End Sub,
+            Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing,
+            Sub() after = Drawn(bigArrow)})
+        Dim clock As New Windows.Forms.Timer() With {.Interval = 150}
+        AddHandler clock.Tick, Sub()
+                                   If steps.Count = 0 Then
+                                       clock.Stop()
+                                       form.Close()
+                                   Else
+                                       Dim nextStep = steps.Dequeue()
+                                       If nextStep IsNot Nothing Then nextStep()
+                                   End If
+                               End Sub
+        AddHandler form.Shown, Sub() clock.Start()
+        Application.Run(form)
+        Assert.False(Same(resting, during), "turning")
+        Assert.True(Same(resting, after), "back at rest")
+        Assert.Equal(90, CInt(bigArrow.ImageRotationAngle))
+        Assert.True(Same(stillResting, stillDuring), "ImageAnimation False")
     End Sub
 End Class
