@@ -308,9 +308,9 @@ Namespace WindowsApplication1
             g.SmoothingMode = SmoothingMode.AntiAlias
             Using outline = MakeOutline(), fill = MakeFill(outline)
                 g.FillPath(fill, outline)
+                DrawImage(g, mImageRotationAngle + 360.0F * mAnimationStep / AnimationSteps)
+                DrawText(g, fill)
             End Using
-            DrawImage(g, mImageRotationAngle + 360.0F * mAnimationStep / AnimationSteps)
-            DrawText(g)
         End Sub
 
         ''' <summary>The button's shape, filling the control; outside it the parent shows through.</summary>
@@ -390,9 +390,10 @@ Namespace WindowsApplication1
 
         ''' <summary>
         ''' Draws the text centred in the button's Font, in its TextStyle: copies of the glyphs
-        ''' behind the face (ForeColor unless the style says otherwise), shifted, shaded or turned.
+        ''' behind the face (ForeColor unless the style says otherwise), shifted, shaded or turned;
+        ''' fill is the button's own.
         ''' </summary>
-        Private Sub DrawText(ByVal g As Graphics)
+        Private Sub DrawText(ByVal g As Graphics, ByVal fill As Brush)
             If String.IsNullOrEmpty(Text) Then Return
             Using glyphs As New GraphicsPath(), format As New StringFormat(), face As New SolidBrush(ForeColor)
                 format.Alignment = StringAlignment.Center
@@ -411,9 +412,7 @@ Namespace WindowsApplication1
                         ' Embossed: only the edges show, the face is the button's own fill.
                         FillAt(g, glyphs, Brushes.White, -1, -1)
                         FillAt(g, glyphs, Brushes.Black, 1, 1)
-                        Using outline = MakeOutline(), fill = MakeFill(outline)
-                            g.FillPath(fill, glyphs)
-                        End Using
+                        g.FillPath(fill, glyphs)
                         Return
                     Case Text_Style.Three
                         ' Solid: a stack of darker copies stepping down to the right.
