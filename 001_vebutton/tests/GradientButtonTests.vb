@@ -20,17 +20,17 @@ Public Class GradientButtonTests
                                                  .ButtonGradientColor1 = Color.Blue, .ButtonGradientColor2 = Color.Blue, .ButtonGradientColor3 = Color.Blue, .Position = 0.5D})
     End Function
 
-    Friend Shared Function Drawn(ByVal c As Control) As Bitmap
+    Private Shared Function Drawn(ByVal c As Control) As Bitmap
         Dim bmp As New Bitmap(c.Width, c.Height)
         c.DrawToBitmap(bmp, New Rectangle(0, 0, c.Width, c.Height))
         Return bmp
     End Function
 
-    Friend Shared Function Near(ByVal actual As Color, ByVal expected As Color) As Boolean
+    Private Shared Function Near(ByVal actual As Color, ByVal expected As Color) As Boolean
         Return Math.Abs(CInt(actual.R) - expected.R) < 40 AndAlso Math.Abs(CInt(actual.G) - expected.G) < 40 AndAlso Math.Abs(CInt(actual.B) - expected.B) < 40
     End Function
 
-    Friend Shared Function Same(ByVal a As Bitmap, ByVal b As Bitmap) As Boolean
+    Private Shared Function Same(ByVal a As Bitmap, ByVal b As Bitmap) As Boolean
         For x = 0 To a.Width - 1
             For y = 0 To a.Height - 1
                 If a.GetPixel(x, y) <> b.GetPixel(x, y) Then Return False
@@ -40,7 +40,7 @@ Public Class GradientButtonTests
     End Function
 
     ''' <summary>A 60x60 image, lime in its top-left quarter and clear elsewhere.</summary>
-    Friend Shared Function Marked() As Bitmap
+    Private Shared Function Marked() As Bitmap
         Dim bmp As New Bitmap(60, 60)
         Using g = Graphics.FromImage(bmp)
             g.FillRectangle(Brushes.Lime, 0, 0, 30, 30)

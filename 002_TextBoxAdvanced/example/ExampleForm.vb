@@ -4,11 +4,11 @@
 Public Class ExampleForm
     Inherits Form
 
-    Friend WithEvents Fecha As New Global.TextBoxAdvanced.TextBoxAdvanced()
-    Friend WithEvents Entero As New Global.TextBoxAdvanced.TextBoxAdvanced()
-    Friend WithEvents Codigo As New Global.TextBoxAdvanced.TextBoxAdvanced()
-    Friend WithEvents Importe As New Global.TextBoxAdvanced.TextBoxAdvanced()
-    Friend WithEvents Notas As New TextBox()
+    Friend Fecha As New Global.TextBoxAdvanced.TextBoxAdvanced()
+    Friend Entero As New Global.TextBoxAdvanced.TextBoxAdvanced()
+    Friend Codigo As New Global.TextBoxAdvanced.TextBoxAdvanced()
+    Friend Importe As New Global.TextBoxAdvanced.TextBoxAdvanced()
+    Friend Notas As New TextBox()
 
     Public Sub New()
         Fecha.AA_TipoCampo = Global.TextBoxAdvanced.TextBoxAdvanced.EnumTipoCampo.Fecha
