@@ -212,8 +212,8 @@ Public Class TextBoxAdvanced
     End Sub
 
     Private Sub onFocusTextBox_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Load
-        ' Captures the designer back colour so LostFocus can restore it.
-        DefaultColor = TextBox1.BackColor
+        ' Captures the designer back colour so LostFocus can restore it, unless the host set one.
+        If DefaultColor.IsEmpty Then DefaultColor = TextBox1.BackColor
     End Sub
 
     Private Sub TextBox1_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles TextBox1.KeyPress
@@ -286,18 +286,19 @@ Public Class TextBoxAdvanced
     End Sub
 
     Private Sub TextBox1_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TextBox1.TextChanged
+        Dim nCursor As Integer = TextBox1.SelectionStart
         ' Lower case wins when both options are on: each step re-raises TextChanged, so running
         ' both would turn the text back and forth without end.
         If bTextoSoloMayusculas AndAlso Not bTextoSoloMinusculas Then
             TextBox1.Text = UCase(TextBox1.Text)
-            ' Replacing Text moves the caret to the start, so it is put back at the end for typing
-            ' to continue.
-            TextBox1.SelectionStart = TextBox1.Text.Length
+            ' Replacing Text moves the caret to the start, so it is put back where it was for typing
+            ' to continue there.
+            TextBox1.SelectionStart = nCursor
         End If
 
         If bTextoSoloMinusculas Then
             TextBox1.Text = LCase(TextBox1.Text)
-            TextBox1.SelectionStart = TextBox1.Text.Length
+            TextBox1.SelectionStart = nCursor
         End If
     End Sub
 End Class

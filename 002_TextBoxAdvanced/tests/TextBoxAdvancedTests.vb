@@ -71,7 +71,7 @@ Public Class TextBoxAdvancedTests
     <Fact>
     Public Sub FocoPintaSuColorSeleccionaYAlSalirRestaura()
         Dim porDefecto As New Campo()
-        Dim propio As New Campo() With {.AA_onFocusColor = Color.Aqua, .AA_TextoSeleccionarEnFoco = False}
+        Dim propio As New Campo() With {.AA_onFocusColor = Color.Aqua, .AA_onLostFocusColor = Color.Pink, .AA_TextoSeleccionarEnFoco = False}
         For Each c In {porDefecto, propio}
             Using f = Hospedar(c)
                 Interno(c).Text = "hola"
@@ -83,7 +83,7 @@ Public Class TextBoxAdvancedTests
                 Assert.Equal(If(c Is propio, Color.Aqua, Color.Yellow), Interno(c).BackColor)
                 Assert.Equal(If(c Is propio, 0, 4), Interno(c).SelectionLength)
                 f.Controls(1).Focus()
-                Assert.Equal(original, Interno(c).BackColor)
+                Assert.Equal(If(c Is propio, Color.Pink, original), Interno(c).BackColor)
             End Using
         Next
     End Sub
@@ -93,9 +93,9 @@ Public Class TextBoxAdvancedTests
         Dim mayus As New Campo() With {.AA_TextoSoloMayusculas = True}
         Dim minus As New Campo() With {.AA_TextoSoloMinusculas = True}
         Dim ambos As New Campo() With {.AA_TextoSoloMayusculas = True, .AA_TextoSoloMinusculas = True}
-        Interno(mayus).Text = "abC"
-        Interno(minus).Text = "AbC"
-        Interno(ambos).Text = "AbC"
+        Interno(mayus).SelectedText = "abC"
+        Interno(minus).SelectedText = "AbC"
+        Interno(ambos).SelectedText = "AbC"
         Assert.Equal("ABC", Interno(mayus).Text)
         Assert.Equal(3, Interno(mayus).SelectionStart)
         Assert.Equal("abc", Interno(minus).Text)
