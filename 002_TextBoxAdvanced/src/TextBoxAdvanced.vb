@@ -211,7 +211,7 @@ Public Class TextBoxAdvanced
         If bSeleccionarContenidoConGotfocus Then TextBox1.SelectAll()
     End Sub
 
-    Private Sub onFocusTextBox_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Load
+    Private Sub TextBoxAdvanced_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Load
         ' Captures the designer back colour so LostFocus can restore it, unless the host set one.
         If DefaultColor.IsEmpty Then DefaultColor = TextBox1.BackColor
     End Sub
