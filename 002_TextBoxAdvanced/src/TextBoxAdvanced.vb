@@ -35,7 +35,7 @@ Public Class TextBoxAdvanced
     Private sLibre3 As String
 
     Private sExpresionRegularValidacion As String
-    Private sFormatoFecha As EnumFormatoFecha
+    Private nFormatoFecha As EnumFormatoFecha
 
     Private bValidacionErronea As Boolean
  
@@ -144,10 +144,10 @@ Public Class TextBoxAdvanced
     ''' </summary>
     Public Property AA_FormatoFecha() As EnumFormatoFecha
         Get
-            Return sFormatoFecha
+            Return nFormatoFecha
         End Get
         Set(ByVal value As EnumFormatoFecha)
-            sFormatoFecha = value
+            nFormatoFecha = value
         End Set
     End Property
 
@@ -242,13 +242,13 @@ Public Class TextBoxAdvanced
                         TextBox1.Text = ""
                     Else
                         bValidacionErronea = False
-                        If Me.sFormatoFecha = EnumFormatoFecha.dd_mm_yyyy Then
+                        If Me.nFormatoFecha = EnumFormatoFecha.dd_mm_yyyy Then
                             ' Dashes are the separator in every format; MM is month, mm would be
                             ' minutes.
                             TextBox1.Text = CDate(TextBox1.Text).ToString("dd-MM-yyyy")
-                        ElseIf Me.sFormatoFecha = EnumFormatoFecha.yyyy_mm_dd Then
+                        ElseIf Me.nFormatoFecha = EnumFormatoFecha.yyyy_mm_dd Then
                             TextBox1.Text = CDate(TextBox1.Text).ToString("yyyy-MM-dd")
-                        ElseIf Me.sFormatoFecha = EnumFormatoFecha.mm_dd_yyyy Then
+                        ElseIf Me.nFormatoFecha = EnumFormatoFecha.mm_dd_yyyy Then
                             TextBox1.Text = CDate(TextBox1.Text).ToString("MM-dd-yyyy")
                         End If
                     End If
