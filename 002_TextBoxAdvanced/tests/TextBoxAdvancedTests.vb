@@ -25,7 +25,7 @@ Public Class TextBoxAdvancedTests
     Private Shared Sub Escribir(campo As Campo, texto As String)
         Interno(campo).Focus()
         Interno(campo).Text = texto
-        GetType(Control).GetMethod("OnKeyPress", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(Interno(campo), {New KeyPressEventArgs(ChrW(13))})
+        GetType(Control).GetMethod("OnKeyPress", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(Interno(campo), {New KeyPressEventArgs(ChrW(Keys.Enter))})
     End Sub
 
     ''' <summary>Types the text and presses Enter in a shown form; returns the text left.</summary>
